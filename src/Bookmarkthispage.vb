@@ -1,0 +1,92 @@
+Public NotInheritable Class Bookmarkthispage
+
+    Private Sub Bookmarkthispage_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        ' Going by the labels, TextBox1 holds the page name and TextBox2 the URL, so the copies
+        ' cross over.
+        TextBox2.Text = Form1.TextBox1.Text
+        TextBox1.Text = Form1.TextBox2.Text
+    End Sub
+
+    Private Sub OKButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+    End Sub
+
+    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
+        ' New Uri throws when the address text is not an absolute URI; only DNS host names go on,
+        ' so IP hosts add nothing.
+        Dim webUri As New Uri(Form1.ComboBox1.Text)
+        If webUri.HostNameType = UriHostNameType.Dns Then
+
+            Dim horizaddress As String = "http://" + webUri.Host + "/favicon.ico"
+
+            Dim myRequest As System.Net.WebRequest = System.Net.WebRequest.Create(horizaddress)
+            Dim myResponse As System.Net.HttpWebResponse
+            ' GetResponse throws on a failed request or error status, leaving every slot
+            ' unchanged.
+            myResponse = CType(myRequest.GetResponse(), System.Net.HttpWebResponse)
+
+
+            Dim myStream As System.IO.Stream = myResponse.GetResponseStream()
+
+
+            Dim myWebImage As Image
+            myWebImage = System.Drawing.Image.FromStream(myStream)
+            ' A slot is free while its ToolTipText is empty; only the first free one of five is
+            ' filled, and nothing changes when all are taken.
+            If Form1.Book1.ToolTipText = "" Then
+                Form1.Book1.ToolTipText = ""
+                Form1.Book1.ToolTipText = Form1.ComboBox1.Text
+                Form1.Book1.Text = TextBox1.Text
+                Form1.Book1.Visible = True
+                My.Settings.Book1 = Form1.Book1.ToolTipText
+                My.Settings.Empty1 = Form1.Book1.Text
+
+                Form1.Book1.Image = myWebImage
+            ElseIf Form1.Book2.ToolTipText = "" Then
+
+                Form1.Book2.Image = myWebImage
+                Form1.Book2.ToolTipText = Form1.ComboBox1.Text
+
+                Form1.Book2.Text = TextBox1.Text
+
+                Form1.Book2.Visible = True
+                My.Settings.Book2 = TextBox1.Text
+                My.Settings.Empty2 = TextBox2.Text
+            ElseIf Form1.Book3.ToolTipText = "" Then
+
+                Form1.Book3.Image = myWebImage
+                Form1.Book3.ToolTipText = Form1.ComboBox1.Text
+
+                Form1.Book3.Text = Form1.TextBox2.Text
+
+                Form1.Book3.Visible = True
+                My.Settings.Book3 = TextBox1.Text
+                My.Settings.Empty3 = TextBox2.Text
+
+            ElseIf Form1.Book4.ToolTipText = "" Then
+
+                Form1.Book4.Image = myWebImage
+                Form1.Book4.ToolTipText = Form1.ComboBox1.Text
+
+                Form1.Book4.Text = Form1.TextBox2.Text
+
+                Form1.Book4.Visible = True
+                My.Settings.Book4 = TextBox1.Text
+                My.Settings.Empty4 = TextBox2.Text
+
+            ElseIf Form1.Book5.ToolTipText = "" Then
+
+                Form1.Book5.Image = myWebImage
+                Form1.Book5.ToolTipText = Form1.ComboBox1.Text
+
+                Form1.Book5.Text = TextBox1.Text
+
+                Form1.Book5.Visible = True
+                My.Settings.Book5 = Form1.Book5.ToolTipText
+                My.Settings.Empty5 = TextBox2.Text
+
+            End If
+        End If
+
+    End Sub
+End Class
