@@ -1,4 +1,4 @@
-Public NotInheritable Class Elsadex_News
+Public Class Elsadex_News
 
     Private Sub Elsadex_News_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Set the title of the form.

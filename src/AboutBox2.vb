@@ -1,0 +1,3 @@
+Public Class AboutBox2
+
+End Class

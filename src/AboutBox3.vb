@@ -1,0 +1,3 @@
+Public Class AboutBox3
+
+End Class

@@ -1,0 +1,3 @@
+Public Class AboutBox4
+
+End Class

@@ -1,0 +1,3 @@
+Public Class Calender
+
+End Class

@@ -1,0 +1,3 @@
+Public Class Facebook
+
+End Class

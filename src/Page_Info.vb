@@ -1,0 +1,3 @@
+Public Class Page_Info
+
+End Class
