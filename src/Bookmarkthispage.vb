@@ -30,7 +30,9 @@ Public NotInheritable Class Bookmarkthispage
 
 
             Dim myWebImage As Image
-            myWebImage = System.Drawing.Image.FromStream(myStream)
+            ' Copied into a new Bitmap so that the response can be closed, as Timer1 does in Form1.
+            myWebImage = New Bitmap(System.Drawing.Image.FromStream(myStream))
+            myResponse.Close()
             ' A slot is free while its ToolTipText is empty; only the first free one of five is
             ' filled, and nothing changes when all are taken.
             If Form1.Book1.ToolTipText = "" Then
@@ -57,7 +59,7 @@ Public NotInheritable Class Bookmarkthispage
                 Form1.Book3.Image = myWebImage
                 Form1.Book3.ToolTipText = Form1.ComboBox1.Text
 
-                Form1.Book3.Text = Form1.TextBox2.Text
+                Form1.Book3.Text = TextBox1.Text
 
                 Form1.Book3.Visible = True
                 My.Settings.Book3 = TextBox1.Text
@@ -68,7 +70,7 @@ Public NotInheritable Class Bookmarkthispage
                 Form1.Book4.Image = myWebImage
                 Form1.Book4.ToolTipText = Form1.ComboBox1.Text
 
-                Form1.Book4.Text = Form1.TextBox2.Text
+                Form1.Book4.Text = TextBox1.Text
 
                 Form1.Book4.Visible = True
                 My.Settings.Book4 = TextBox1.Text
@@ -82,7 +84,7 @@ Public NotInheritable Class Bookmarkthispage
                 Form1.Book5.Text = TextBox1.Text
 
                 Form1.Book5.Visible = True
-                My.Settings.Book5 = Form1.Book5.ToolTipText
+                My.Settings.Book5 = TextBox1.Text
                 My.Settings.Empty5 = TextBox2.Text
 
             End If

@@ -453,6 +453,10 @@ Public Class Form1
         Facebook.Show()
     End Sub
 
+    Private Sub ElsadexNewsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ElsadexNewsToolStripMenuItem.Click
+        Elsadex_News.Show()
+    End Sub
+
     Private Sub AddOnsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddOnsToolStripMenuItem.Click
 
     End Sub
