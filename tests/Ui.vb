@@ -55,7 +55,10 @@ Friend Module Ui
         For Each open In Application.OpenForms.Cast(Of Form)().ToList()
             open.Dispose()
         Next
-        My.Forms.AboutBox1 = Nothing
+        ' The default instances that timers made without showing them, such as AboutBox1.
+        For Each instance In My.Forms.GetType().GetProperties()
+            instance.SetValue(My.Forms, Nothing)
+        Next
     End Sub
 
     Private Sub Failed(ByVal sender As Object, ByVal e As ThreadExceptionEventArgs)
@@ -92,13 +95,14 @@ Friend Module Ui
     End Sub
 
     ''' <summary>
-    ''' A fresh start, as a user's next start: every window closed, the settings given (stored),
-    ''' then My.Forms' Form1 shown and its first page loaded.
+    ''' A start, as a user's next start: every window closed, the settings reset unless the start
+    ''' is not fresh, the given ones stored, then My.Forms' Form1 shown and its first page loaded.
     ''' </summary>
-    Friend Sub Start(Optional ByVal homepage As String = "http://start.test/home", Optional ByVal settings As Action = Nothing)
+    Friend Sub Start(Optional ByVal homepage As String = "http://start.test/home", Optional ByVal settings As Action = Nothing,
+                     Optional ByVal fresh As Boolean = True)
         Run(Sub()
                 CloseAll()
-                My.Settings.Reset()
+                If fresh Then My.Settings.Reset()
                 My.Settings.Homepage = homepage
                 If settings IsNot Nothing Then settings()
                 My.Settings.Save()

@@ -1,0 +1,204 @@
+Imports System.IO
+Imports System.Net
+Imports System.Threading
+
+Public Class BrowsingTests
+
+    Private Shared ReadOnly Property Form As Form1
+        Get
+            Return My.Forms.Form1
+        End Get
+    End Property
+
+    <Fact>
+    Public Sub LoadShowsTitleAddressHistoryAndStatus()
+        Ui.Start("http://feedback.test/page")
+        Ui.WaitFor(Function() Form.Text.StartsWith("feedback.test/page - Elsadex Platinum(Special Edition)") AndAlso
+                       Form.ToolStripStatusLabel1.Text = Ui.Browser().StatusText, "the window title and status")
+        Ui.Run(Sub()
+                   Assert.Equal("feedback.test/page", Form.TabControl1.SelectedTab.Text)
+                   Assert.Equal("http://feedback.test/page", Form.ComboBox1.Text)
+                   Assert.Equal("Done", Form.ToolStripStatusLabel1.Text)
+                   Assert.Equal(Form.ToolStripProgressBar1.Maximum, Form.ToolStripProgressBar1.Value)
+                   Assert.False(Form.PictureBox2.Visible)
+                   My.Settings.Reload()
+                   Assert.Contains("http://feedback.test/page", My.Settings.History.Cast(Of String)())
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SiteIconComesFromTheHostUnlessOnBrowserHome()
+        Ui.Start("http://icon.test/page")
+        Ui.WaitFor(Function() Form.PictureBox1.Image IsNot Nothing, "the site icon")
+        Dim expected As Bitmap
+        Using response = WebRequest.Create("http://icon.test/favicon.ico").GetResponse()
+            expected = New Bitmap(response.GetResponseStream())
+        End Using
+        Ui.Run(Sub() Assert.Equal(expected.GetPixel(8, 8), CType(Form.PictureBox1.Image, Bitmap).GetPixel(8, 8)))
+        Go("http://browserhome.example/")
+        Ui.WaitFor(Function() Not Form.Timer1.Enabled, "Timer4 to stop Timer1")
+        Go("http://icon.test/other")
+        Ui.WaitFor(Function() Form.Timer1.Enabled, "Timer4 to start Timer1")
+    End Sub
+
+    ''' <summary>Types an address as a user does (a click first, which keeps Timer2 off it) and clicks Go.</summary>
+    Private Shared Sub Go(ByVal url As String)
+        Ui.Run(Sub()
+                   Ui.Raise(Form.ComboBox1, "OnClick", EventArgs.Empty)
+                   Form.ComboBox1.Text = url
+                   Form.Button6.PerformClick()
+               End Sub)
+        Ui.WaitLoaded(url)
+    End Sub
+
+    <Fact>
+    Public Sub TypedAddressLoadsOnGoAndOnEnter()
+        Ui.Start()
+        Ui.Run(Sub()
+                   Ui.Raise(Form.ComboBox1, "OnClick", EventArgs.Empty)
+                   Form.ComboBox1.Text = "http://typed.test/one"
+               End Sub)
+        Thread.Sleep(500)
+        Ui.Run(Sub()
+                   Assert.Equal("http://typed.test/one", Form.ComboBox1.Text)
+                   Form.Button6.PerformClick()
+               End Sub)
+        Ui.WaitLoaded("http://typed.test/one")
+        Ui.Run(Sub()
+                   Ui.Raise(Form.ComboBox1, "OnClick", EventArgs.Empty)
+                   Form.ComboBox1.Text = "http://typed.test/two"
+                   Ui.PressEnter(Form.ComboBox1)
+               End Sub)
+        Ui.WaitLoaded("http://typed.test/two")
+    End Sub
+
+    <Fact>
+    Public Sub BackForwardRefreshStopAndHome()
+        Ui.Start("http://history.test/first")
+        Go("http://history.test/second")
+        Ui.Run(Sub() Form.Button1.PerformClick())
+        Ui.WaitLoaded("http://history.test/first")
+        Ui.Run(Sub() Form.Button2.PerformClick())
+        Ui.WaitLoaded("http://history.test/second")
+        Dim loads = Function() My.Settings.History.Cast(Of String)().Count(Function(url) url = "http://history.test/second")
+        Dim before = Ui.Read(loads)
+        Ui.Run(Sub() Form.Button3.PerformClick())
+        Ui.WaitFor(Function() loads() = before + 1, "the reload")
+        Ui.Run(Sub()
+                   Ui.Browser().Navigate("http://history.test/stopped")
+                   Form.Button4.PerformClick()
+               End Sub)
+        Thread.Sleep(500)
+        Ui.Run(Sub() Assert.Equal("http://history.test/second", Ui.Browser().Url.ToString()))
+        Ui.Run(Sub() Form.Button5.PerformClick())
+        Ui.WaitLoaded("http://www.google.com/")
+    End Sub
+
+    <Fact>
+    Public Sub NewTabsAreSelectedAtHomepageAndCloseTabKeepsOne()
+        Ui.Start()
+        Ui.Run(Sub() Form.AddTabToolStripMenuItem.PerformClick())
+        Ui.WaitLoaded("http://www.google.com/")
+        Ui.Run(Sub() Form.Button7.PerformClick())
+        Ui.WaitLoaded("http://www.google.com/")
+        Ui.Run(Sub()
+                   Dim pages = Form.TabControl1.TabPages
+                   Assert.Equal(3, pages.Count)
+                   Assert.Equal(2, Form.TabControl1.SelectedIndex)
+                   Assert.Equal(3, pages.Cast(Of TabPage)().Select(Function(page) page.Controls(0)).OfType(Of WebBrowser)().Distinct().Count())
+                   Assert.Equal("http://start.test/home", CType(pages(0).Controls(0), WebBrowser).Url.ToString())
+                   Form.TabControl1.SelectedIndex = 0
+                   Form.RemoveTabToolStripMenuItem.PerformClick()
+                   Assert.Equal(2, pages.Count)
+                   Assert.Equal(1, Form.TabControl1.SelectedIndex)
+                   Form.RemoveTabToolStripMenuItem.PerformClick()
+                   Form.RemoveTabToolStripMenuItem.PerformClick()
+                   Assert.Equal(1, pages.Count)
+                   ' The count of tabs is kept, so the next new tab is selected again.
+                   Form.Button7.PerformClick()
+                   Assert.Equal(1, Form.TabControl1.SelectedIndex)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SearchLoadsTheChosenSiteWithTheQuery()
+        Ui.Start()
+        Ui.Run(Sub()
+                   Form.WikipediaToolStripMenuItem.PerformClick()
+                   Assert.Equal("Wikipedia(En) Search", Form.ToolStripSplitButton1.ToolTipText)
+                   Form.ToolStripComboBox1.Text = "Fox"
+                   Form.ToolStripButton1.PerformClick()
+               End Sub)
+        Ui.WaitLoaded("http://wikipedia.org/wiki/Fox")
+        Ui.Run(Sub()
+                   Form.GoogleToolStripMenuItem.PerformClick()
+                   Ui.PressEnter(Form.ToolStripComboBox1)
+               End Sub)
+        Ui.WaitLoaded("http://www.google.com/search?hl=en&q=Fox&aq=f&oq=&aqi=g10")
+        Ui.Run(Sub() Assert.Contains("q: Fox", Ui.Browser().DocumentText))
+        Ui.Run(Sub()
+                   Form.ElsadexSearchToolStripMenuItem.PerformClick()
+                   Assert.Equal("Elsadex", Form.Label1.Text)
+                   Form.ToolStripButton1.PerformClick()
+                   Ui.PressEnter(Form.ToolStripComboBox1)
+                   Assert.False(Ui.Browser().IsBusy)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub WorkOfflineShowsTheOfflineMessage()
+        Ui.Start()
+        Ui.Run(Sub()
+                   Form.WorkOfflineToolStripMenuItem.PerformClick()
+                   Assert.Equal("You are in offline mode", Ui.Browser().DocumentText)
+                   Assert.True(Form.WorkOfflineToolStripMenuItem.Checked)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub NewWindowStartsTheProgramAgain()
+        Ui.Start()
+        Environment.CurrentDirectory = Ui.Folder
+        Dim started = Function() Directory.GetDirectories("/proc").Where(Function(folder) IsProgram(folder)).ToList()
+        Dim before = started()
+        Ui.Run(Sub() Form.NewWindowToolStripMenuItem.PerformClick())
+        Dim added As String = Nothing
+        Ui.WaitFor(Function()
+                       added = started().Except(before).FirstOrDefault()
+                       Return added IsNot Nothing
+                   End Function, "a second program")
+        Process.GetProcessById(Integer.Parse(Path.GetFileName(added))).Kill()
+    End Sub
+
+    Private Shared Function IsProgram(ByVal folder As String) As Boolean
+        Try
+            Return File.ReadAllText(Path.Combine(folder, "cmdline")).Contains("Elsadex Platinum(Special Edition).exe")
+        Catch ex As Exception
+            Return False
+        End Try
+    End Function
+
+    <Fact>
+    Public Sub PageErrorModeBrowsesAndFollowsEachNavigation()
+        Ui.Start()
+        Dim errors = My.Forms.Form2
+        Dim loaded = Function(url As String) Function() errors.WebBrowser1.Url IsNot Nothing AndAlso
+                         errors.WebBrowser1.Url.ToString() = url AndAlso errors.ToolStripComboBox1.Text = url
+        Ui.Run(Sub() Form.ElsadexPageErrorsToolStripMenuItem.PerformClick())
+        errors = Ui.Read(Function() My.Forms.Form2)
+        Ui.WaitFor(loaded("http://www.google.com/"), "Form2's start page")
+        Ui.Run(Sub()
+                   errors.ToolStripComboBox1.Text = "http://errors.test/one"
+                   errors.ToolStripButton4.PerformClick()
+               End Sub)
+        Ui.WaitFor(loaded("http://errors.test/one"), "Go")
+        Ui.Run(Sub()
+                   errors.ToolStripComboBox1.Text = "http://errors.test/two"
+                   Ui.PressEnter(errors.ToolStripComboBox1)
+               End Sub)
+        Ui.WaitFor(loaded("http://errors.test/two"), "Enter")
+        Ui.Run(Sub() errors.ToolStripButton1.PerformClick())
+        Ui.WaitFor(loaded("http://errors.test/one"), "Back")
+    End Sub
+
+End Class
