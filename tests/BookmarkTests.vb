@@ -1,18 +1,12 @@
 Public Class BookmarkTests
 
-    Private Shared ReadOnly Property Form As Form1
-        Get
-            Return My.Forms.Form1
-        End Get
-    End Property
-
     ''' <summary>Opens the dialog on the page shown, as a user does, and bookmarks it under a name.</summary>
     Private Shared Sub Bookmark(ByVal url As String, ByVal name As String, ByVal item As ToolStripMenuItem)
         Dim title = New Uri(url).Host & New Uri(url).AbsolutePath
-        Ui.Run(Sub() Form.Button5.PerformClick())
+        Ui.Run(Sub() MainForm.Button5.PerformClick())
         Ui.Run(Sub() Ui.Browser().Navigate(url))
         Ui.WaitLoaded(url)
-        Ui.WaitFor(Function() Form.TextBox2.Text = title, "Timer2 to copy the title")
+        Ui.WaitFor(Function() MainForm.TextBox2.Text = title, "Timer2 to copy the title")
         Ui.Run(Sub()
                    My.Forms.Bookmarkthispage = Nothing
                    item.PerformClick()
@@ -27,18 +21,18 @@ Public Class BookmarkTests
     <Fact>
     Public Sub BookmarksFillFreeSlotsLoadAndDelete()
         Ui.Start()
-        Bookmark("http://marks.test/one", "One", Form.BookmarkThisPageToolStripMenuItem)
-        Bookmark("http://marks.test/two", "Two", Form.AddToBookmarksToolStripMenuItem)
+        Bookmark("http://marks.test/one", "One", MainForm.BookmarkThisPageToolStripMenuItem)
+        Bookmark("http://marks.test/two", "Two", MainForm.AddToBookmarksToolStripMenuItem)
         Ui.Run(Sub()
-                   Assert.Equal({"One", "http://marks.test/one"}, {Form.Book1.Text, Form.Book1.ToolTipText})
-                   Assert.Equal({"Two", "http://marks.test/two"}, {Form.Book2.Text, Form.Book2.ToolTipText})
-                   Assert.NotNull(Form.Book1.Image)
-                   Assert.Equal("", Form.Book3.ToolTipText)
-                   Form.Book1.PerformClick()
+                   Assert.Equal({"One", "http://marks.test/one"}, {MainForm.Book1.Text, MainForm.Book1.ToolTipText})
+                   Assert.Equal({"Two", "http://marks.test/two"}, {MainForm.Book2.Text, MainForm.Book2.ToolTipText})
+                   Assert.NotNull(MainForm.Book1.Image)
+                   Assert.Equal("", MainForm.Book3.ToolTipText)
+                   MainForm.Book1.PerformClick()
                End Sub)
         Ui.WaitLoaded("http://marks.test/one")
         Ui.Run(Sub()
-                   Form.DeleteToolStripMenuItem3.PerformClick()
+                   MainForm.DeleteToolStripMenuItem3.PerformClick()
                    My.Settings.Reload()
                    Assert.Equal({"One", "http://marks.test/one", "", ""}, {My.Settings.Empty1, My.Settings.Book1, My.Settings.Book2, My.Settings.Empty2})
                End Sub)
@@ -47,14 +41,14 @@ Public Class BookmarkTests
     <Fact>
     Public Sub FiveBookmarksKeepNameAndAddressThroughARestart()
         Ui.Start()
-        Dim items = Ui.Read(Function() {Form.Book1, Form.Book2, Form.Book3, Form.Book4, Form.Book5})
+        Dim items = Ui.Read(Function() {MainForm.Book1, MainForm.Book2, MainForm.Book3, MainForm.Book4, MainForm.Book5})
         For slot = 1 To 5
-            Bookmark("http://slots.test/" & slot, "Name " & slot, Form.BookmarkThisPageToolStripMenuItem)
+            Bookmark("http://slots.test/" & slot, "Name " & slot, MainForm.BookmarkThisPageToolStripMenuItem)
             Ui.Run(Sub() Assert.Equal("Name " & slot, items(slot - 1).Text))
         Next
         Ui.Start(fresh:=False)
         Ui.Run(Sub()
-                   items = {Form.Book1, Form.Book2, Form.Book3, Form.Book4, Form.Book5}
+                   items = {MainForm.Book1, MainForm.Book2, MainForm.Book3, MainForm.Book4, MainForm.Book5}
                    For slot = 1 To 5
                        Assert.Equal({"Name " & slot, "http://slots.test/" & slot}, {items(slot - 1).Text, items(slot - 1).ToolTipText})
                    Next

@@ -4,23 +4,17 @@ Imports System.Threading
 
 Public Class BrowsingTests
 
-    Private Shared ReadOnly Property Form As Form1
-        Get
-            Return My.Forms.Form1
-        End Get
-    End Property
-
     <Fact>
     Public Sub LoadShowsTitleAddressHistoryAndStatus()
         Ui.Start("http://feedback.test/page")
-        Ui.WaitFor(Function() Form.Text.StartsWith("feedback.test/page - Elsadex Platinum(Special Edition)") AndAlso
-                       Form.ToolStripStatusLabel1.Text = Ui.Browser().StatusText, "the window title and status")
+        Ui.WaitFor(Function() MainForm.Text.StartsWith("feedback.test/page - Elsadex Platinum(Special Edition)") AndAlso
+                       MainForm.ToolStripStatusLabel1.Text = Ui.Browser().StatusText, "the window title and status")
         Ui.Run(Sub()
-                   Assert.Equal("feedback.test/page", Form.TabControl1.SelectedTab.Text)
-                   Assert.Equal("http://feedback.test/page", Form.ComboBox1.Text)
-                   Assert.Equal("Done", Form.ToolStripStatusLabel1.Text)
-                   Assert.Equal(Form.ToolStripProgressBar1.Maximum, Form.ToolStripProgressBar1.Value)
-                   Assert.False(Form.PictureBox2.Visible)
+                   Assert.Equal("feedback.test/page", MainForm.TabControl1.SelectedTab.Text)
+                   Assert.Equal("http://feedback.test/page", MainForm.ComboBox1.Text)
+                   Assert.Equal("Done", MainForm.ToolStripStatusLabel1.Text)
+                   Assert.Equal(MainForm.ToolStripProgressBar1.Maximum, MainForm.ToolStripProgressBar1.Value)
+                   Assert.False(MainForm.PictureBox2.Visible)
                    My.Settings.Reload()
                    Assert.Contains("http://feedback.test/page", My.Settings.History.Cast(Of String)())
                End Sub)
@@ -29,24 +23,24 @@ Public Class BrowsingTests
     <Fact>
     Public Sub SiteIconComesFromTheHostUnlessOnBrowserHome()
         Ui.Start("http://icon.test/page")
-        Ui.WaitFor(Function() Form.PictureBox1.Image IsNot Nothing, "the site icon")
+        Ui.WaitFor(Function() MainForm.PictureBox1.Image IsNot Nothing, "the site icon")
         Dim expected As Bitmap
         Using response = WebRequest.Create("http://icon.test/favicon.ico").GetResponse()
             expected = New Bitmap(response.GetResponseStream())
         End Using
-        Ui.Run(Sub() Assert.Equal(expected.GetPixel(8, 8), CType(Form.PictureBox1.Image, Bitmap).GetPixel(8, 8)))
+        Ui.Run(Sub() Assert.Equal(expected.GetPixel(8, 8), CType(MainForm.PictureBox1.Image, Bitmap).GetPixel(8, 8)))
         Go("http://browserhome.example/")
-        Ui.WaitFor(Function() Not Form.Timer1.Enabled, "Timer4 to stop Timer1")
+        Ui.WaitFor(Function() Not MainForm.Timer1.Enabled, "Timer4 to stop Timer1")
         Go("http://icon.test/other")
-        Ui.WaitFor(Function() Form.Timer1.Enabled, "Timer4 to start Timer1")
+        Ui.WaitFor(Function() MainForm.Timer1.Enabled, "Timer4 to start Timer1")
     End Sub
 
     ''' <summary>Types an address as a user does (a click first, which keeps Timer2 off it) and clicks Go.</summary>
     Private Shared Sub Go(ByVal url As String)
         Ui.Run(Sub()
-                   Ui.Raise(Form.ComboBox1, "OnClick", EventArgs.Empty)
-                   Form.ComboBox1.Text = url
-                   Form.Button6.PerformClick()
+                   Ui.Raise(MainForm.ComboBox1, "OnClick", EventArgs.Empty)
+                   MainForm.ComboBox1.Text = url
+                   MainForm.Button6.PerformClick()
                End Sub)
         Ui.WaitLoaded(url)
     End Sub
@@ -55,19 +49,19 @@ Public Class BrowsingTests
     Public Sub TypedAddressLoadsOnGoAndOnEnter()
         Ui.Start()
         Ui.Run(Sub()
-                   Ui.Raise(Form.ComboBox1, "OnClick", EventArgs.Empty)
-                   Form.ComboBox1.Text = "http://typed.test/one"
+                   Ui.Raise(MainForm.ComboBox1, "OnClick", EventArgs.Empty)
+                   MainForm.ComboBox1.Text = "http://typed.test/one"
                End Sub)
         Thread.Sleep(500)
         Ui.Run(Sub()
-                   Assert.Equal("http://typed.test/one", Form.ComboBox1.Text)
-                   Form.Button6.PerformClick()
+                   Assert.Equal("http://typed.test/one", MainForm.ComboBox1.Text)
+                   MainForm.Button6.PerformClick()
                End Sub)
         Ui.WaitLoaded("http://typed.test/one")
         Ui.Run(Sub()
-                   Ui.Raise(Form.ComboBox1, "OnClick", EventArgs.Empty)
-                   Form.ComboBox1.Text = "http://typed.test/two"
-                   Ui.PressEnter(Form.ComboBox1)
+                   Ui.Raise(MainForm.ComboBox1, "OnClick", EventArgs.Empty)
+                   MainForm.ComboBox1.Text = "http://typed.test/two"
+                   Ui.PressEnter(MainForm.ComboBox1)
                End Sub)
         Ui.WaitLoaded("http://typed.test/two")
     End Sub
@@ -76,47 +70,47 @@ Public Class BrowsingTests
     Public Sub BackForwardRefreshStopAndHome()
         Ui.Start("http://history.test/first")
         Go("http://history.test/second")
-        Ui.Run(Sub() Form.Button1.PerformClick())
+        Ui.Run(Sub() MainForm.Button1.PerformClick())
         Ui.WaitLoaded("http://history.test/first")
-        Ui.Run(Sub() Form.Button2.PerformClick())
+        Ui.Run(Sub() MainForm.Button2.PerformClick())
         Ui.WaitLoaded("http://history.test/second")
         Dim loads = Function() My.Settings.History.Cast(Of String)().Count(Function(url) url = "http://history.test/second")
         Dim before = Ui.Read(loads)
-        Ui.Run(Sub() Form.Button3.PerformClick())
+        Ui.Run(Sub() MainForm.Button3.PerformClick())
         Ui.WaitFor(Function() loads() = before + 1, "the reload")
         Ui.Run(Sub()
                    Ui.Browser().Navigate("http://history.test/stopped")
-                   Form.Button4.PerformClick()
+                   MainForm.Button4.PerformClick()
                End Sub)
         Thread.Sleep(500)
         Ui.Run(Sub() Assert.Equal("http://history.test/second", Ui.Browser().Url.ToString()))
-        Ui.Run(Sub() Form.Button5.PerformClick())
+        Ui.Run(Sub() MainForm.Button5.PerformClick())
         Ui.WaitLoaded("http://www.google.com/")
     End Sub
 
     <Fact>
     Public Sub NewTabsAreSelectedAtHomepageAndCloseTabKeepsOne()
         Ui.Start()
-        Ui.Run(Sub() Form.AddTabToolStripMenuItem.PerformClick())
+        Ui.Run(Sub() MainForm.AddTabToolStripMenuItem.PerformClick())
         Ui.WaitLoaded("http://www.google.com/")
-        Ui.Run(Sub() Form.Button7.PerformClick())
+        Ui.Run(Sub() MainForm.Button7.PerformClick())
         Ui.WaitLoaded("http://www.google.com/")
         Ui.Run(Sub()
-                   Dim pages = Form.TabControl1.TabPages
+                   Dim pages = MainForm.TabControl1.TabPages
                    Assert.Equal(3, pages.Count)
-                   Assert.Equal(2, Form.TabControl1.SelectedIndex)
+                   Assert.Equal(2, MainForm.TabControl1.SelectedIndex)
                    Assert.Equal(3, pages.Cast(Of TabPage)().Select(Function(page) page.Controls(0)).OfType(Of WebBrowser)().Distinct().Count())
                    Assert.Equal("http://start.test/home", CType(pages(0).Controls(0), WebBrowser).Url.ToString())
-                   Form.TabControl1.SelectedIndex = 0
-                   Form.RemoveTabToolStripMenuItem.PerformClick()
+                   MainForm.TabControl1.SelectedIndex = 0
+                   MainForm.RemoveTabToolStripMenuItem.PerformClick()
                    Assert.Equal(2, pages.Count)
-                   Assert.Equal(1, Form.TabControl1.SelectedIndex)
-                   Form.RemoveTabToolStripMenuItem.PerformClick()
-                   Form.RemoveTabToolStripMenuItem.PerformClick()
+                   Assert.Equal(1, MainForm.TabControl1.SelectedIndex)
+                   MainForm.RemoveTabToolStripMenuItem.PerformClick()
+                   MainForm.RemoveTabToolStripMenuItem.PerformClick()
                    Assert.Equal(1, pages.Count)
                    ' The count of tabs is kept, so the next new tab is selected again.
-                   Form.Button7.PerformClick()
-                   Assert.Equal(1, Form.TabControl1.SelectedIndex)
+                   MainForm.Button7.PerformClick()
+                   Assert.Equal(1, MainForm.TabControl1.SelectedIndex)
                End Sub)
     End Sub
 
@@ -124,23 +118,23 @@ Public Class BrowsingTests
     Public Sub SearchLoadsTheChosenSiteWithTheQuery()
         Ui.Start()
         Ui.Run(Sub()
-                   Form.WikipediaToolStripMenuItem.PerformClick()
-                   Assert.Equal("Wikipedia(En) Search", Form.ToolStripSplitButton1.ToolTipText)
-                   Form.ToolStripComboBox1.Text = "Fox"
-                   Form.ToolStripButton1.PerformClick()
+                   MainForm.WikipediaToolStripMenuItem.PerformClick()
+                   Assert.Equal("Wikipedia(En) Search", MainForm.ToolStripSplitButton1.ToolTipText)
+                   MainForm.ToolStripComboBox1.Text = "Fox"
+                   MainForm.ToolStripButton1.PerformClick()
                End Sub)
         Ui.WaitLoaded("http://wikipedia.org/wiki/Fox")
         Ui.Run(Sub()
-                   Form.GoogleToolStripMenuItem.PerformClick()
-                   Ui.PressEnter(Form.ToolStripComboBox1)
+                   MainForm.GoogleToolStripMenuItem.PerformClick()
+                   Ui.PressEnter(MainForm.ToolStripComboBox1)
                End Sub)
         Ui.WaitLoaded("http://www.google.com/search?hl=en&q=Fox&aq=f&oq=&aqi=g10")
         Ui.Run(Sub() Assert.Contains("q: Fox", Ui.Browser().DocumentText))
         Ui.Run(Sub()
-                   Form.ElsadexSearchToolStripMenuItem.PerformClick()
-                   Assert.Equal("Elsadex", Form.Label1.Text)
-                   Form.ToolStripButton1.PerformClick()
-                   Ui.PressEnter(Form.ToolStripComboBox1)
+                   MainForm.ElsadexSearchToolStripMenuItem.PerformClick()
+                   Assert.Equal("Elsadex", MainForm.Label1.Text)
+                   MainForm.ToolStripButton1.PerformClick()
+                   Ui.PressEnter(MainForm.ToolStripComboBox1)
                    Assert.False(Ui.Browser().IsBusy)
                End Sub)
     End Sub
@@ -149,9 +143,9 @@ Public Class BrowsingTests
     Public Sub WorkOfflineShowsTheOfflineMessage()
         Ui.Start()
         Ui.Run(Sub()
-                   Form.WorkOfflineToolStripMenuItem.PerformClick()
+                   MainForm.WorkOfflineToolStripMenuItem.PerformClick()
                    Assert.Equal("You are in offline mode", Ui.Browser().DocumentText)
-                   Assert.True(Form.WorkOfflineToolStripMenuItem.Checked)
+                   Assert.True(MainForm.WorkOfflineToolStripMenuItem.Checked)
                End Sub)
     End Sub
 
@@ -161,7 +155,7 @@ Public Class BrowsingTests
         Environment.CurrentDirectory = Ui.Folder
         Dim started = Function() Directory.GetDirectories("/proc").Where(Function(folder) IsProgram(folder)).ToList()
         Dim before = started()
-        Ui.Run(Sub() Form.NewWindowToolStripMenuItem.PerformClick())
+        Ui.Run(Sub() MainForm.NewWindowToolStripMenuItem.PerformClick())
         Dim added As String = Nothing
         Ui.WaitFor(Function()
                        added = started().Except(before).FirstOrDefault()
@@ -184,7 +178,7 @@ Public Class BrowsingTests
         Dim errors = My.Forms.Form2
         Dim loaded = Function(url As String) Function() errors.WebBrowser1.Url IsNot Nothing AndAlso
                          errors.WebBrowser1.Url.ToString() = url AndAlso errors.ToolStripComboBox1.Text = url
-        Ui.Run(Sub() Form.ElsadexPageErrorsToolStripMenuItem.PerformClick())
+        Ui.Run(Sub() MainForm.ElsadexPageErrorsToolStripMenuItem.PerformClick())
         errors = Ui.Read(Function() My.Forms.Form2)
         Ui.WaitFor(loaded("http://www.google.com/"), "Form2's start page")
         Ui.Run(Sub()

@@ -112,6 +112,12 @@ Friend Module Ui
         WaitLoaded(homepage)
     End Sub
 
+    Friend ReadOnly Property MainForm As Form1
+        Get
+            Return My.Forms.Form1
+        End Get
+    End Property
+
     ''' <summary>The selected tab's browser, as the program's handlers find it.</summary>
     Friend Function Browser() As WebBrowser
         Return CType(My.Forms.Form1.TabControl1.SelectedTab.Controls(0), WebBrowser)

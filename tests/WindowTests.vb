@@ -2,16 +2,10 @@ Imports System.IO
 
 Public Class WindowTests
 
-    Private Shared ReadOnly Property Form As Form1
-        Get
-            Return My.Forms.Form1
-        End Get
-    End Property
-
     <Fact>
     Public Sub PageInfoShowsAddressSourceAndType()
         Ui.Start("http://info.test/page")
-        Ui.Run(Sub() Form.WebpagePropertiesToolStripMenuItem.PerformClick())
+        Ui.Run(Sub() MainForm.WebpagePropertiesToolStripMenuItem.PerformClick())
         Ui.WaitFor(Function() My.Forms.Page_Info.Visible AndAlso My.Forms.Page_Info.Label6.Text <> "" AndAlso
                        My.Forms.Page_Info.Label4.Text = "http://info.test/page", "Timer3")
         Ui.Run(Sub()
@@ -26,14 +20,14 @@ Public Class WindowTests
     Public Sub AccountNameAppearsInTheWindowTitle()
         Ui.Start("http://account.test/page")
         Ui.Run(Sub()
-                   Form.CreateAnElsadexAccountToolStripMenuItem.PerformClick()
+                   MainForm.CreateAnElsadexAccountToolStripMenuItem.PerformClick()
                    Assert.True(My.Forms.AboutBox1.Visible)
                    My.Forms.AboutBox1.TextBox1.Text = "Alice"
                    My.Forms.AboutBox1.Button1.PerformClick()
-                   Form.CreateAnElsadexAccountToolStripMenuItem1.PerformClick()
+                   MainForm.CreateAnElsadexAccountToolStripMenuItem1.PerformClick()
                    Assert.True(My.Forms.AboutBox1.Visible)
                End Sub)
-        Ui.WaitFor(Function() Form.Text = "account.test/page - Elsadex Platinum(Special Edition)(Alice)", "the account in the title")
+        Ui.WaitFor(Function() MainForm.Text = "account.test/page - Elsadex Platinum(Special Edition)(Alice)", "the account in the title")
     End Sub
 
     <Fact>
@@ -45,10 +39,10 @@ Public Class WindowTests
         Process.Start("chmod", "+x " & Path.Combine(bin, "calc.exe")).WaitForExit()
         Environment.SetEnvironmentVariable("PATH", bin & ":" & Environment.GetEnvironmentVariable("PATH"))
         Ui.Run(Sub()
-                   Form.ElsadexNewsToolStripMenuItem.PerformClick()
-                   Form.CalenderToolStripMenuItem.PerformClick()
-                   Form.FacebookToolStripMenuItem.PerformClick()
-                   Form.CaculatorToolStripMenuItem.PerformClick()
+                   MainForm.ElsadexNewsToolStripMenuItem.PerformClick()
+                   MainForm.CalenderToolStripMenuItem.PerformClick()
+                   MainForm.FacebookToolStripMenuItem.PerformClick()
+                   MainForm.CaculatorToolStripMenuItem.PerformClick()
                    Assert.True(My.Forms.Elsadex_News.Visible)
                    Assert.True(My.Forms.Calender.MonthCalendar1.Visible)
                End Sub)

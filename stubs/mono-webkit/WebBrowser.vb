@@ -4,7 +4,6 @@
 ' IWebBrowser through EngineProxy, which hands each call on to an Engine (see EngineProxy.vb).
 Imports System.IO
 Imports System.Net
-Imports System.Text.RegularExpressions
 
 Namespace Mono.WebKit
 

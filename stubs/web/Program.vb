@@ -21,7 +21,9 @@ Module Program
         Try
             Using connection = client, stream = client.GetStream()
                 Dim reader As New StreamReader(stream, Encoding.ASCII)
-                Dim target = reader.ReadLine().Split(" "c)(1)
+                Dim requestLine = reader.ReadLine()
+                If requestLine Is Nothing Then Return
+                Dim target = requestLine.Split(" "c)(1)
                 Dim host = ""
                 Dim header = reader.ReadLine()
                 Do While header <> ""
