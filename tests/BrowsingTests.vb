@@ -36,10 +36,10 @@ Public Class BrowsingTests
     End Sub
 
     ''' <summary>Types an address as a user does (a click first, which keeps Timer2 off it) and clicks Go.</summary>
-    Private Shared Sub Go(ByVal url As String)
+    Private Shared Sub Go(ByVal url As String, Optional ByVal typed As String = Nothing)
         Ui.Run(Sub()
                    Ui.Raise(MainForm.ComboBox1, "OnClick", EventArgs.Empty)
-                   MainForm.ComboBox1.Text = url
+                   MainForm.ComboBox1.Text = If(typed, url)
                    MainForm.Button6.PerformClick()
                End Sub)
         Ui.WaitLoaded(url)
@@ -64,6 +64,18 @@ Public Class BrowsingTests
                    Ui.PressEnter(MainForm.ComboBox1)
                End Sub)
         Ui.WaitLoaded("http://typed.test/two")
+    End Sub
+
+    <Fact>
+    Public Sub EmptyOrMalformedAddressEndsInAPageAndTheProgramGoesOn()
+        Ui.Start()
+        Ui.Run(Sub()
+                   MainForm.ComboBox1.Text = ""
+                   Ui.PressEnter(MainForm.ComboBox1)
+               End Sub)
+        Ui.WaitLoaded("about:blank")
+        Go("about:neterror?u=hello%20world", "hello world")
+        Ui.Run(Sub() Assert.Contains("hello world", Ui.Browser().DocumentText))
     End Sub
 
     <Fact>
@@ -112,6 +124,22 @@ Public Class BrowsingTests
                    MainForm.Button7.PerformClick()
                    Assert.Equal(1, MainForm.TabControl1.SelectedIndex)
                End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Runs ClosedTab in a process of its own: only in a process's first AppDomain does the finalizer
+    ''' thread run as in the program, with no remoting context, which the engine's proxy must bear.
+    ''' </summary>
+    <Fact>
+    Public Sub AClosedTabsBrowserIsFinalizedWithoutACrash()
+        Dim run As New ProcessStartInfo("mono", """" & Path.Combine(Ui.Folder, "TalnoTec.Tests.exe") & """") With {
+            .UseShellExecute = False, .RedirectStandardError = True}
+        Using child = Process.Start(run)
+            Dim errors = child.StandardError.ReadToEnd()
+            Assert.True(child.WaitForExit(60000))
+            Assert.DoesNotContain("Exception", errors)
+            Assert.Equal(0, child.ExitCode)
+        End Using
     End Sub
 
     <Fact>
@@ -196,3 +224,16 @@ Public Class BrowsingTests
     End Sub
 
 End Class
+
+''' <summary>The program's run in AClosedTabsBrowserIsFinalizedWithoutACrash: a new tab, File > Close Tab, a collection, then the window closed.</summary>
+Friend Module ClosedTab
+    Sub Main()
+        Dim form = My.Forms.Form1
+        form.Show()
+        form.Button7.PerformClick()
+        form.RemoveTabToolStripMenuItem.PerformClick()
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
+        form.Close()
+    End Sub
+End Module

@@ -15,8 +15,13 @@ Namespace Mono.WebKit
     Public Class EngineProxyAttribute
         Inherits ProxyAttribute
 
+        ''' <summary>
+        ''' The proxy stands for a plain MarshalByRefObject, not for the context-bound serverType: Mono
+        ''' skips the proxy of a context-bound type on a thread in its target context, which for this
+        ''' proxy is none, as the finalizer thread's is, and an IWebBrowser call there has no body.
+        ''' </summary>
         Public Overrides Function CreateInstance(ByVal serverType As Type) As MarshalByRefObject
-            Return CType(New EngineProxy(serverType).GetTransparentProxy(), MarshalByRefObject)
+            Return CType(New EngineProxy(GetType(MarshalByRefObject)).GetTransparentProxy(), MarshalByRefObject)
         End Function
     End Class
 

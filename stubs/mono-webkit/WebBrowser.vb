@@ -24,7 +24,8 @@ Namespace Mono.WebKit
         ' Counts the loads begun; a fetch whose number is no longer current was stopped or replaced.
         Private loadNumber As Integer
         Private request As WebRequest
-        Private page As Page
+        ' As a real engine's, a new browser holds an empty about:blank page until its first load.
+        Private page As New Page("about:blank", "", "text/html")
 
         Public Function Load(ByVal handle As IntPtr, ByVal width As Integer, ByVal height As Integer) As Boolean
             owner = Control.FromHandle(handle)
@@ -50,10 +51,18 @@ Namespace Mono.WebKit
         Public ReadOnly Property Initialized As Boolean = True
         Public Property Offline As Boolean
 
-        ''' <summary>Loads an address as a new history entry; text that is no absolute URL is read as http.</summary>
+        ''' <summary>
+        ''' Loads an address as a new history entry. An empty address loads about:blank; text that is no
+        ''' absolute URL is read as http, and text that makes no URI that way either loads the error page
+        ''' under an about:neterror address that holds the text.
+        ''' </summary>
         Public Sub Go(ByVal url As String) Implements INavigation.Go
             Dim uri As Uri = Nothing
-            If Not System.Uri.TryCreate(url, UriKind.Absolute, uri) Then uri = New Uri("http://" & url)
+            If String.IsNullOrEmpty(url) Then
+                uri = New Uri("about:blank")
+            ElseIf Not System.Uri.TryCreate(url, UriKind.Absolute, uri) AndAlso Not System.Uri.TryCreate("http://" & url, UriKind.Absolute, uri) Then
+                uri = New Uri("about:neterror?u=" & System.Uri.EscapeDataString(url))
+            End If
             visited.RemoveRange(index + 1, visited.Count - index - 1)
             visited.Add(uri.AbsoluteUri)
             index = visited.Count - 1
@@ -139,7 +148,14 @@ Namespace Mono.WebKit
                 Return
             End If
             Dim number = loadNumber
-            request = WebRequest.Create(url)
+            Try
+                request = WebRequest.Create(url)
+            Catch ex As NotSupportedException
+                ' A scheme that nothing here fetches ends at once in the error page; about:neterror holds
+                ' the text that made no URI, shown there as it was typed.
+                Finish(url, ErrorPage(ex.Message, System.Uri.UnescapeDataString(url)), "text/html", number)
+                Return
+            End Try
             Dim fetching = request
             Threading.ThreadPool.QueueUserWorkItem(
                 Sub()
@@ -150,12 +166,20 @@ Namespace Mono.WebKit
                             html = reader.ReadToEnd()
                         End Using
                     Catch ex As System.Exception
-                        Dim text = WebUtility.HtmlEncode(ex.Message)
-                        html = "<html><head><title>" & text & "</title></head><body><h1>" & text & "</h1><p>" & WebUtility.HtmlEncode(url) & "</p></body></html>"
+                        html = ErrorPage(ex.Message, url)
                     End Try
-                    If Not owner.IsDisposed Then owner.BeginInvoke(Sub() Finish(url, html, contentType, number))
+                    Try
+                        owner.BeginInvoke(Sub() Finish(url, html, contentType, number))
+                    Catch ex As InvalidOperationException
+                        ' The browser's window went away during the fetch: no one is left to tell.
+                    End Try
                 End Sub)
         End Sub
+
+        Private Shared Function ErrorPage(ByVal message As String, ByVal url As String) As String
+            Dim text = WebUtility.HtmlEncode(message)
+            Return "<html><head><title>" & text & "</title></head><body><h1>" & text & "</h1><p>" & WebUtility.HtmlEncode(url) & "</p></body></html>"
+        End Function
 
         Private Sub Finish(ByVal url As String, ByVal html As String, ByVal contentType As String, ByVal number As Integer)
             If number <> loadNumber Then Return
