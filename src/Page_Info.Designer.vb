@@ -52,6 +52,7 @@ Partial Class Page_Info
         Me.Label4.Name = "Label4"
         Me.Label4.TabIndex = 1
         Me.Label4.Text = "URL"
+        Me.Label4.UseMnemonic = False
         '
         'Label1
         '

@@ -95,14 +95,20 @@ Friend Module Ui
     End Sub
 
     ''' <summary>
-    ''' A start, as a user's next start: every window closed, the settings reset unless the start
-    ''' is not fresh, the given ones stored, then My.Forms' Form1 shown and its first page loaded.
+    ''' A start, as a user's next start: every window closed, the settings reset, or, for a start
+    ''' that is not fresh, My.Application's shutdown raised as at the program's exit and the settings
+    ''' read back from disk; then the given ones stored, My.Forms' Form1 shown and its first page loaded.
     ''' </summary>
     Friend Sub Start(Optional ByVal homepage As String = "http://start.test/home", Optional ByVal settings As Action = Nothing,
                      Optional ByVal fresh As Boolean = True)
         Run(Sub()
                 CloseAll()
-                If fresh Then My.Settings.Reset()
+                If fresh Then
+                    My.Settings.Reset()
+                Else
+                    My.Application.GetType().GetMethod("OnShutdown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(My.Application, Nothing)
+                    My.Settings.Reload()
+                End If
                 My.Settings.Homepage = homepage
                 If settings IsNot Nothing Then settings()
                 My.Settings.Save()
