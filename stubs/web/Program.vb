@@ -39,8 +39,10 @@ Module Program
                     body = Encoding.UTF8.GetBytes(MakePage(url))
                     contentType = "text/html; charset=utf-8"
                 End If
+                ' Mono keeps a proxy's connection by Proxy-Connection, not Connection: both say close.
                 Dim head = Encoding.ASCII.GetBytes("HTTP/1.1 200 OK" & vbCrLf & "Content-Type: " & contentType & vbCrLf &
-                    "Content-Length: " & body.Length & vbCrLf & "Connection: close" & vbCrLf & vbCrLf)
+                    "Content-Length: " & body.Length & vbCrLf & "Connection: close" & vbCrLf &
+                    "Proxy-Connection: close" & vbCrLf & vbCrLf)
                 stream.Write(head, 0, head.Length)
                 stream.Write(body, 0, body.Length)
             End Using
