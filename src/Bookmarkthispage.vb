@@ -12,27 +12,30 @@ Public NotInheritable Class Bookmarkthispage
     End Sub
 
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
-        ' New Uri throws when the address text is not an absolute URI; only DNS host names go on,
-        ' so IP hosts add nothing.
-        Dim webUri As New Uri(Form1.ComboBox1.Text)
-        If webUri.HostNameType = UriHostNameType.Dns Then
+        ' Only an absolute address with a DNS host name goes on, so text that makes no URI and IP
+        ' hosts add nothing.
+        Dim webUri As Uri = Nothing
+        If Uri.TryCreate(Form1.ComboBox1.Text, UriKind.Absolute, webUri) AndAlso webUri.HostNameType = UriHostNameType.Dns Then
 
             Dim horizaddress As String = "http://" + webUri.Host + "/favicon.ico"
 
             Dim myRequest As System.Net.WebRequest = System.Net.WebRequest.Create(horizaddress)
-            Dim myResponse As System.Net.HttpWebResponse
-            ' GetResponse throws on a failed request or error status, leaving every slot
-            ' unchanged.
-            myResponse = CType(myRequest.GetResponse(), System.Net.HttpWebResponse)
+            Dim myWebImage As Image = Nothing
+            ' A failed request, an error status or a response that isn't an image leaves the
+            ' bookmark without an icon.
+            Try
+                Using myResponse As System.Net.HttpWebResponse = CType(myRequest.GetResponse(), System.Net.HttpWebResponse)
 
 
-            Dim myStream As System.IO.Stream = myResponse.GetResponseStream()
+                    Dim myStream As System.IO.Stream = myResponse.GetResponseStream()
 
 
-            Dim myWebImage As Image
-            ' Copied into a new Bitmap so that the response can be closed, as Timer1 does in Form1.
-            myWebImage = New Bitmap(System.Drawing.Image.FromStream(myStream))
-            myResponse.Close()
+                    ' Copied into a new Bitmap so that the response can be closed, as Timer1 does in Form1.
+                    myWebImage = New Bitmap(System.Drawing.Image.FromStream(myStream))
+                End Using
+            Catch ex As System.Net.WebException
+            Catch ex As ArgumentException
+            End Try
             ' A slot is free while its ToolTipText is empty; only the first free one of five is
             ' filled, and nothing changes when all are taken.
             If Form1.Book1.ToolTipText = "" Then

@@ -18,28 +18,31 @@ Public Class Form1
     ''' Mirrors the loading progress of a browser into the status bar and shows the loading image.
     ''' </summary>
     Private Sub Loading(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserProgressChangedEventArgs)
-        ' Maximum is set before Value so Value is never above Maximum, which the progress bar
-        ' rejects with an exception.
+        ' Maximum is set before Value, and Value is kept between Minimum and Maximum, which the
+        ' progress bar rejects with an exception: the browser may report -1 at completion.
         ToolStripProgressBar1.Maximum = e.MaximumProgress
-        ToolStripProgressBar1.Value = e.CurrentProgress
+        ToolStripProgressBar1.Value = Math.Min(Math.Max(e.CurrentProgress, ToolStripProgressBar1.Minimum), ToolStripProgressBar1.Maximum)
         PictureBox2.Visible = True
     End Sub
 
     ''' <summary>
-    ''' Runs when a page finishes loading. It reads the selected tab's browser rather than sender,
-    ''' so the title and address always describe the tab on screen.
+    ''' Runs when a page finishes loading. The completed page's own tab gets its title and History
+    ''' its address; the address box and its polling follow it only while its tab is on screen.
     ''' </summary>
     Private Sub Done(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs)
-        TabControl1.SelectedTab.Text = CType(TabControl1.SelectedTab.Controls(0), WebBrowser).DocumentTitle
-        ComboBox1.Text = CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Url.ToString
-        TextBox1.Text = CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Url.ToString
-        ' Restarts the address polling that a new tab or a click in the address box stopped.
-        Timer2.Start()
+        Dim page As WebBrowser = CType(sender, WebBrowser)
+        page.Parent.Text = page.DocumentTitle
+        If page Is TabControl1.SelectedTab.Controls(0) Then
+            ComboBox1.Text = page.Url.ToString
+            TextBox1.Text = page.Url.ToString
+            ' Restarts the address polling that a new tab or a click in the address box stopped.
+            Timer2.Start()
+        End If
         Timer3.Start()
         PictureBox2.Visible = False
         ' Every completed page is appended, so repeats and reloads produce duplicate entries. It
         ' is saved at once so the history survives a crash.
-        My.Settings.History.Add(ComboBox1.Text)
+        My.Settings.History.Add(page.Url.ToString)
         My.Settings.Save()
     End Sub
 
@@ -117,7 +120,10 @@ Public Class Form1
         ' At least one tab is always kept, because the handlers read SelectedTab.Controls(0) and
         ' would fail with no tab selected.
         If Not TabControl1.TabPages.Count = 1 Then
+            ' The removed page is disposed with its browser, which ends the browser's load.
+            Dim removed As TabPage = TabControl1.SelectedTab
             TabControl1.TabPages.RemoveAt(TabControl1.SelectedIndex)
+            removed.Dispose()
             ' After a removal, the last tab is selected, not the neighbour of the removed one.
             TabControl1.SelectTab(TabControl1.TabPages.Count - 1)
             ' Keeps the count equal to TabPages.Count.
@@ -146,16 +152,22 @@ Public Class Form1
                     ' Always asks for the root icon over http, whatever scheme the page used.
                     Dim faviconUriString As String = "http://" + uriResult.Host + "/favicon.ico"
                     Dim req As WebRequest = WebRequest.Create(faviconUriString)
-                    ' GetResponse throws a WebException when the server returns an error status
-                    ' such as 404.
-                    Dim response As HttpWebResponse = req.GetResponse()
-                    Dim touche As Stream = response.GetResponseStream()
-                    ' Copying into a new Bitmap detaches the image from the response stream, which
-                    ' Image.FromStream needs to stay open. That lets the response be closed on the
-                    ' next line.
-                    Dim Image As Image = New Bitmap(Drawing.Bitmap.FromStream(touche))
-                    response.Close()
-                    PictureBox1.Image = Image
+                    ' An error status such as 404, an unreachable host or a response that isn't an
+                    ' image leaves no icon.
+                    Try
+                        Using response As HttpWebResponse = req.GetResponse()
+                            Dim touche As Stream = response.GetResponseStream()
+                            ' Copying into a new Bitmap detaches the image from the response stream,
+                            ' which Image.FromStream needs to stay open. That lets the response be
+                            ' closed at End Using.
+                            Dim Image As Image = New Bitmap(Drawing.Bitmap.FromStream(touche))
+                            PictureBox1.Image = Image
+                        End Using
+                    Catch ex As WebException
+                        PictureBox1.Image = Nothing
+                    Catch ex As ArgumentException
+                        PictureBox1.Image = Nothing
+                    End Try
                 End If
             End If
         End If
@@ -291,43 +303,43 @@ Public Class Form1
     ''' </summary>
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
         If Label1.Text = "Wikipedia (En)" Then
-            CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://wikipedia.org/wiki/" & ToolStripComboBox1.Text)
+            CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://wikipedia.org/wiki/" & Uri.EscapeDataString(ToolStripComboBox1.Text))
         End If
         If Label1.Text = "Google" Then
-            ' The query text is inserted into the URL exactly as typed.
-            CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://www.google.com/search?hl=en&q=" & ToolStripComboBox1.Text & "&aq=f&oq=&aqi=g10")
+            ' The query text is escaped, so that &, # and + stay part of the query.
+            CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://www.google.com/search?hl=en&q=" & Uri.EscapeDataString(ToolStripComboBox1.Text) & "&aq=f&oq=&aqi=g10")
         End If
         If Label1.Text = "Yahoo" Then
-            CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://search.yahoo.com/search?p=" & ToolStripComboBox1.Text & "&fr=yfp-t-152&toggle=1&cop=mss&ei=UTF-8")
+            CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://search.yahoo.com/search?p=" & Uri.EscapeDataString(ToolStripComboBox1.Text) & "&fr=yfp-t-152&toggle=1&cop=mss&ei=UTF-8")
         End If
         If Label1.Text = "Bing" Then
-            CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://www.bing.com/search?q=" & ToolStripComboBox1.Text & "&FORM=MSNH11&scope=msn")
+            CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://www.bing.com/search?q=" & Uri.EscapeDataString(ToolStripComboBox1.Text) & "&FORM=MSNH11&scope=msn")
         End If
         If Label1.Text = "Youtube" Then
-            CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://www.youtube.com/results?search_query=" & ToolStripComboBox1.Text & "&search_type=&aq=f")
+            CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://www.youtube.com/results?search_query=" & Uri.EscapeDataString(ToolStripComboBox1.Text) & "&search_type=&aq=f")
         End If
         If Label1.Text = "Dictionary.com" Then
-            CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://dictionary.reference.com/browse/" & ToolStripComboBox1.Text)
+            CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://dictionary.reference.com/browse/" & Uri.EscapeDataString(ToolStripComboBox1.Text))
         End If
         If Label1.Text = "MDBG" Then
-            CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://usa.mdbg.net/chindict/chindict.php?page=worddictbasic&wdqb=" & ToolStripComboBox1.Text & "&wdrst=0&wdeac=1")
+            CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://usa.mdbg.net/chindict/chindict.php?page=worddictbasic&wdqb=" & Uri.EscapeDataString(ToolStripComboBox1.Text) & "&wdrst=0&wdeac=1")
         End If
         If Label1.Text = "Amazon" Then
-            CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://www.amazon.com/s/ref=nb_ss_gw?url=search-alias%3Daps&field-keywords=" & ToolStripComboBox1.Text & "&x=0&y=0")
+            CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://www.amazon.com/s/ref=nb_ss_gw?url=search-alias%3Daps&field-keywords=" & Uri.EscapeDataString(ToolStripComboBox1.Text) & "&x=0&y=0")
         End If
         If Label1.Text = "E-Bay" Then
-            CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://shop.ebay.com/?_from=R40&_trksid=p3907.m38.l1313&_nkw=" & ToolStripComboBox1.Text & "&_sacat=See-All-Categories")
+            CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://shop.ebay.com/?_from=R40&_trksid=p3907.m38.l1313&_nkw=" & Uri.EscapeDataString(ToolStripComboBox1.Text) & "&_sacat=See-All-Categories")
         End If
 
 
         If Label1.Text = "Google Images" Then
-            CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://images.google.com/images?hl=en&q=" & ToolStripComboBox1.Text & "&btnG=Search+Images&gbv=2&aq=f&oq=")
+            CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://images.google.com/images?hl=en&q=" & Uri.EscapeDataString(ToolStripComboBox1.Text) & "&btnG=Search+Images&gbv=2&aq=f&oq=")
         End If
         If Label1.Text = "Yahoo Images" Then
-            CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://images.search.yahoo.com/search/images;_ylt=A0WTefZG4mRKfVoBzg6LuLkF?p=" & ToolStripComboBox1.Text & "&ei=utf-8&iscqry=&fr=sfp")
+            CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://images.search.yahoo.com/search/images;_ylt=A0WTefZG4mRKfVoBzg6LuLkF?p=" & Uri.EscapeDataString(ToolStripComboBox1.Text) & "&ei=utf-8&iscqry=&fr=sfp")
         End If
         If Label1.Text = "Bing Images" Then
-            CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://www.bing.com/images/search?q=" & ToolStripComboBox1.Text & "&go=&form=QB&qs=n")
+            CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://www.bing.com/images/search?q=" & Uri.EscapeDataString(ToolStripComboBox1.Text) & "&go=&form=QB&qs=n")
         End If
     End Sub
 
@@ -515,42 +527,42 @@ Public Class Form1
     Private Sub ToolStripComboBox1_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ToolStripComboBox1.KeyDown
         If e.KeyCode = 13 Then
             If Label1.Text = "Wikipedia (En)" Then
-                CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://wikipedia.org/wiki/" & ToolStripComboBox1.Text)
+                CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://wikipedia.org/wiki/" & Uri.EscapeDataString(ToolStripComboBox1.Text))
             End If
             If Label1.Text = "Google" Then
-                CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://www.google.com/search?hl=en&q=" & ToolStripComboBox1.Text & "&aq=f&oq=&aqi=g10")
+                CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://www.google.com/search?hl=en&q=" & Uri.EscapeDataString(ToolStripComboBox1.Text) & "&aq=f&oq=&aqi=g10")
             End If
             If Label1.Text = "Yahoo" Then
-                CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://search.yahoo.com/search?p=" & ToolStripComboBox1.Text & "&fr=yfp-t-152&toggle=1&cop=mss&ei=UTF-8")
+                CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://search.yahoo.com/search?p=" & Uri.EscapeDataString(ToolStripComboBox1.Text) & "&fr=yfp-t-152&toggle=1&cop=mss&ei=UTF-8")
             End If
             If Label1.Text = "Bing" Then
-                CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://www.bing.com/search?q=" & ToolStripComboBox1.Text & "&FORM=MSNH11&scope=msn")
+                CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://www.bing.com/search?q=" & Uri.EscapeDataString(ToolStripComboBox1.Text) & "&FORM=MSNH11&scope=msn")
             End If
             If Label1.Text = "Youtube" Then
-                CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://www.youtube.com/results?search_query=" & ToolStripComboBox1.Text & "&search_type=&aq=f")
+                CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://www.youtube.com/results?search_query=" & Uri.EscapeDataString(ToolStripComboBox1.Text) & "&search_type=&aq=f")
             End If
             If Label1.Text = "Dictionary.com" Then
-                CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://dictionary.reference.com/browse/" & ToolStripComboBox1.Text)
+                CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://dictionary.reference.com/browse/" & Uri.EscapeDataString(ToolStripComboBox1.Text))
             End If
             If Label1.Text = "MDBG" Then
-                CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://usa.mdbg.net/chindict/chindict.php?page=worddictbasic&wdqb=" & ToolStripComboBox1.Text & "&wdrst=0&wdeac=1")
+                CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://usa.mdbg.net/chindict/chindict.php?page=worddictbasic&wdqb=" & Uri.EscapeDataString(ToolStripComboBox1.Text) & "&wdrst=0&wdeac=1")
             End If
             If Label1.Text = "Amazon" Then
-                CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://www.amazon.com/s/ref=nb_ss_gw?url=search-alias%3Daps&field-keywords=" & ToolStripComboBox1.Text & "&x=0&y=0")
+                CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://www.amazon.com/s/ref=nb_ss_gw?url=search-alias%3Daps&field-keywords=" & Uri.EscapeDataString(ToolStripComboBox1.Text) & "&x=0&y=0")
             End If
             If Label1.Text = "E-Bay" Then
-                CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://shop.ebay.com/?_from=R40&_trksid=p3907.m38.l1313&_nkw=" & ToolStripComboBox1.Text & "&_sacat=See-All-Categories")
+                CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://shop.ebay.com/?_from=R40&_trksid=p3907.m38.l1313&_nkw=" & Uri.EscapeDataString(ToolStripComboBox1.Text) & "&_sacat=See-All-Categories")
             End If
 
 
             If Label1.Text = "Google Images" Then
-                CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://images.google.com/images?hl=en&q=" & ToolStripComboBox1.Text & "&btnG=Search+Images&gbv=2&aq=f&oq=")
+                CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://images.google.com/images?hl=en&q=" & Uri.EscapeDataString(ToolStripComboBox1.Text) & "&btnG=Search+Images&gbv=2&aq=f&oq=")
             End If
             If Label1.Text = "Yahoo Images" Then
-                CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://images.search.yahoo.com/search/images;_ylt=A0WTefZG4mRKfVoBzg6LuLkF?p=" & ToolStripComboBox1.Text & "&ei=utf-8&iscqry=&fr=sfp")
+                CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://images.search.yahoo.com/search/images;_ylt=A0WTefZG4mRKfVoBzg6LuLkF?p=" & Uri.EscapeDataString(ToolStripComboBox1.Text) & "&ei=utf-8&iscqry=&fr=sfp")
             End If
             If Label1.Text = "Bing Images" Then
-                CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://www.bing.com/images/search?q=" & ToolStripComboBox1.Text & "&go=&form=QB&qs=n")
+                CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://www.bing.com/images/search?q=" & Uri.EscapeDataString(ToolStripComboBox1.Text) & "&go=&form=QB&qs=n")
             End If
         End If
 

@@ -39,6 +39,23 @@ Public Class BookmarkTests
     End Sub
 
     <Fact>
+    Public Sub AnUnreachableIconLeavesABookmarkWithoutOneAndTextThatMakesNoAddressAddsNone()
+        Ui.Start()
+        Ui.Offline(Sub() Ui.Run(Sub()
+                                    MainForm.BookmarkThisPageToolStripMenuItem.PerformClick()
+                                    My.Forms.Bookmarkthispage.Button1.PerformClick()
+                                    Assert.Equal("http://start.test/home", MainForm.Book1.ToolTipText)
+                                    Assert.Null(MainForm.Book1.Image)
+                                End Sub))
+        Ui.Run(Sub()
+                   Ui.Raise(MainForm.ComboBox1, "OnClick", EventArgs.Empty)
+                   MainForm.ComboBox1.Text = "partial.test/page"
+                   My.Forms.Bookmarkthispage.Button1.PerformClick()
+                   Assert.Equal("", MainForm.Book2.ToolTipText)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub FiveBookmarksKeepNameAndAddressThroughARestart()
         Ui.Start()
         Dim items = Ui.Read(Function() {MainForm.Book1, MainForm.Book2, MainForm.Book3, MainForm.Book4, MainForm.Book5})

@@ -15,6 +15,9 @@ Public Class BrowsingTests
                    Assert.Equal("Done", MainForm.ToolStripStatusLabel1.Text)
                    Assert.Equal(MainForm.ToolStripProgressBar1.Maximum, MainForm.ToolStripProgressBar1.Value)
                    Assert.False(MainForm.PictureBox2.Visible)
+                   ' A browser that reports -1 at completion leaves the bar empty.
+                   Ui.Raise(Ui.Browser(), "OnProgressChanged", New WebBrowserProgressChangedEventArgs(-1, 100))
+                   Assert.Equal(0, MainForm.ToolStripProgressBar1.Value)
                    My.Settings.Reload()
                    Assert.Contains("http://feedback.test/page", My.Settings.History.Cast(Of String)())
                End Sub)
@@ -33,6 +36,7 @@ Public Class BrowsingTests
         Ui.WaitFor(Function() Not MainForm.Timer1.Enabled, "Timer4 to stop Timer1")
         Go("http://icon.test/other")
         Ui.WaitFor(Function() MainForm.Timer1.Enabled, "Timer4 to start Timer1")
+        Ui.Offline(Sub() Ui.WaitFor(Function() MainForm.PictureBox1.Image Is Nothing, "an unreachable icon to clear the box"))
     End Sub
 
     ''' <summary>Types an address as a user does (a click first, which keeps Timer2 off it) and clicks Go.</summary>
@@ -114,6 +118,7 @@ Public Class BrowsingTests
                    Assert.Equal(3, pages.Cast(Of TabPage)().Select(Function(page) page.Controls(0)).OfType(Of WebBrowser)().Distinct().Count())
                    Assert.Equal("http://start.test/home", CType(pages(0).Controls(0), WebBrowser).Url.ToString())
                    MainForm.TabControl1.SelectedIndex = 0
+                   Dim closed = pages(0).Controls(0)
                    MainForm.RemoveTabToolStripMenuItem.PerformClick()
                    Assert.Equal(2, pages.Count)
                    Assert.Equal(1, MainForm.TabControl1.SelectedIndex)
@@ -123,7 +128,17 @@ Public Class BrowsingTests
                    ' The count of tabs is kept, so the next new tab is selected again.
                    MainForm.Button7.PerformClick()
                    Assert.Equal(1, MainForm.TabControl1.SelectedIndex)
+                   Assert.True(closed.IsDisposed)
                End Sub)
+        ' A tab that completes behind the selected one gets its own title, and History its address.
+        Ui.WaitLoaded("http://www.google.com/")
+        Dim behind = Ui.Read(Function() MainForm.TabControl1.SelectedTab)
+        Ui.Run(Sub()
+                   Ui.Browser().Navigate("http://behind.test/page")
+                   MainForm.Button7.PerformClick()
+               End Sub)
+        Ui.WaitLoaded("http://www.google.com/")
+        Ui.WaitFor(Function() behind.Text = "behind.test/page" AndAlso My.Settings.History.Contains("http://behind.test/page"), "the tab behind")
     End Sub
 
     ''' <summary>

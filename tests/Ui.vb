@@ -142,6 +142,17 @@ Friend Module Ui
             Nothing, {args.GetType()}, Nothing).Invoke(target, {args})
     End Sub
 
+    ''' <summary>Runs work with the web out of reach: the proxy of each new request refuses connections.</summary>
+    Friend Sub Offline(ByVal work As Action)
+        Dim online = WebRequest.DefaultWebProxy
+        WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:1")
+        Try
+            work()
+        Finally
+            WebRequest.DefaultWebProxy = online
+        End Try
+    End Sub
+
     Friend Sub PressEnter(ByVal target As Object)
         Raise(target, "OnKeyDown", New KeyEventArgs(Keys.Enter))
     End Sub
