@@ -17,9 +17,9 @@ Public NotInheritable Class Bookmarkthispage
         Dim webUri As Uri = Nothing
         If Uri.TryCreate(Form1.ComboBox1.Text, UriKind.Absolute, webUri) AndAlso webUri.HostNameType = UriHostNameType.Dns Then
 
-            Dim horizaddress As String = "http://" + webUri.Host + "/favicon.ico"
+            Dim faviconAddress As String = "http://" + webUri.Host + "/favicon.ico"
 
-            Dim myRequest As System.Net.WebRequest = System.Net.WebRequest.Create(horizaddress)
+            Dim myRequest As System.Net.WebRequest = System.Net.WebRequest.Create(faviconAddress)
             Dim myWebImage As Image = Nothing
             ' A failed request, an error status or a response that isn't an image leaves the
             ' bookmark without an icon.
