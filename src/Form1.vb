@@ -11,7 +11,7 @@ Public Class Form1
     ''' is 3, so the fourth page lands at index 3 and SelectTab(3) selects it. Every add or remove
     ''' of a tab must change it by one.
     ''' </summary>
-    Dim int As Integer = 0
+    Dim tabCount As Integer = 0
 
 
     ''' <summary>
@@ -61,7 +61,7 @@ Public Class Form1
         AddHandler r.ProgressChanged, AddressOf Loading
         AddHandler r.DocumentCompleted, AddressOf Done
         ' After the first tab, the count is 1 and matches TabPages.Count.
-        int = int + 1
+        tabCount = tabCount + 1
         ' This navigation uses the stored homepage. The assignment further down only affects tabs
         ' and Home clicks after this point.
         CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate(My.Settings.Homepage)
@@ -102,13 +102,13 @@ Public Class Form1
 
         ' The count equals the new page's index only while it matches TabPages.Count before the
         ' add.
-        TabControl1.SelectTab(int)
+        TabControl1.SelectTab(tabCount)
         r.Name = "Web Browser"
         r.Dock = DockStyle.Fill
         TabControl1.SelectedTab.Controls.Add(r)
         AddHandler r.ProgressChanged, AddressOf Loading
         AddHandler r.DocumentCompleted, AddressOf Done
-        int = int + 1
+        tabCount = tabCount + 1
         CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate(My.Settings.Homepage)
         ' Stops address polling so the address box isn't overwritten until the new page completes
         ' and Done restarts it.
@@ -127,7 +127,7 @@ Public Class Form1
             ' After a removal, the last tab is selected, not the neighbour of the removed one.
             TabControl1.SelectTab(TabControl1.TabPages.Count - 1)
             ' Keeps the count equal to TabPages.Count.
-            int = int - 1
+            tabCount = tabCount - 1
         End If
     End Sub
 
@@ -480,13 +480,13 @@ Public Class Form1
         Dim r As New WebBrowser
         TabControl1.TabPages.Add("New Page")
 
-        TabControl1.SelectTab(int)
+        TabControl1.SelectTab(tabCount)
         r.Name = "Web Browser"
         r.Dock = DockStyle.Fill
         TabControl1.SelectedTab.Controls.Add(r)
         AddHandler r.ProgressChanged, AddressOf Loading
         AddHandler r.DocumentCompleted, AddressOf Done
-        int = int + 1
+        tabCount = tabCount + 1
         CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate(My.Settings.Homepage)
         Timer2.Stop()
     End Sub
