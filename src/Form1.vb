@@ -223,8 +223,7 @@ Public Class Form1
     End Sub
 
     Private Sub ComboBox1_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ComboBox1.KeyDown
-        ' Key code 13 is Enter.
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate(ComboBox1.Text)
         End If
     End Sub
@@ -525,7 +524,7 @@ Public Class Form1
     ''' must be kept identical.
     ''' </summary>
     Private Sub ToolStripComboBox1_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ToolStripComboBox1.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             If Label1.Text = "Wikipedia (En)" Then
                 CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://wikipedia.org/wiki/" & Uri.EscapeDataString(ToolStripComboBox1.Text))
             End If
