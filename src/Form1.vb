@@ -141,7 +141,7 @@ Public Class Form1
         ' ComboBox1 and TextBox1 are both set from the page URL, so they match only when the user
         ' hasn't edited the address. The title check passes only after Done has renamed the tab.
         If ComboBox1.Text = TextBox1.Text Then
-            If TabControl1.SelectedTab.Text = CType(TabControl1.SelectedTab.Controls(0), WebBrowser).DocumentTitle.ToString Then
+            If TabControl1.SelectedTab.Text = CType(TabControl1.SelectedTab.Controls(0), WebBrowser).DocumentTitle Then
                 ' New Uri throws UriFormatException when the address box holds text that isn't an
                 ' absolute URI.
                 Dim uriResult As Uri = New Uri(ComboBox1.Text)
@@ -156,12 +156,11 @@ Public Class Form1
                     ' image leaves no icon.
                     Try
                         Using response As HttpWebResponse = req.GetResponse()
-                            Dim touche As Stream = response.GetResponseStream()
+                            Dim iconStream As Stream = response.GetResponseStream()
                             ' Copying into a new Bitmap detaches the image from the response stream,
                             ' which Image.FromStream needs to stay open. That lets the response be
                             ' closed at End Using.
-                            Dim Image As Image = New Bitmap(Drawing.Bitmap.FromStream(touche))
-                            PictureBox1.Image = Image
+                            PictureBox1.Image = New Bitmap(Image.FromStream(iconStream))
                         End Using
                     Catch ex As WebException
                         PictureBox1.Image = Nothing
@@ -190,7 +189,7 @@ Public Class Form1
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
-        CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate(My.Settings.Homepage.ToString)
+        CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate(My.Settings.Homepage)
     End Sub
 
 
@@ -209,7 +208,7 @@ Public Class Form1
 
         ComboBox1.Text = CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Url.ToString
         TextBox1.Text = CType(TabControl1.SelectedTab.Controls(0), WebBrowser).Url.ToString
-        TextBox2.Text = CType(TabControl1.SelectedTab.Controls(0), WebBrowser).DocumentTitle.ToString
+        TextBox2.Text = CType(TabControl1.SelectedTab.Controls(0), WebBrowser).DocumentTitle
         ' The window title ends with AboutBox1's text in brackets. Timer5 writes the plain title
         ' when that text is empty.
         Me.Text = CType(TabControl1.SelectedTab.Controls(0), WebBrowser).DocumentTitle & " - Elsadex Platinum(Special Edition)(" & AboutBox1.TextBox1.Text & ")"
@@ -275,7 +274,7 @@ Public Class Form1
         End If
         ' Copies the whole page source on every tick.
         Page_Info.RichTextBox1.Text = CType(TabControl1.SelectedTab.Controls(0), WebBrowser).DocumentText
-        Page_Info.Label6.Text = CType(TabControl1.SelectedTab.Controls(0), WebBrowser).DocumentType.ToString
+        Page_Info.Label6.Text = CType(TabControl1.SelectedTab.Controls(0), WebBrowser).DocumentType
     End Sub
 
     Private Sub WebpagePropertiesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WebpagePropertiesToolStripMenuItem.Click
